@@ -7,7 +7,13 @@ Public Class findreplace
 
     Public Sub findtext()
         ' InStr counts from 1 and returns 0 when absent, so "b" in "abc" gives 2.
-        InStr(mainwindow.RichTextBox1.Text, txt_find.Text)
+        Dim found As Integer = InStr(mainwindow.RichTextBox1.Text, txt_find.Text)
+        If found > 0 Then
+            mainwindow.RichTextBox1.Select(found - 1, txt_find.Text.Length)
+            If txt_replace.Text <> "" Then
+                mainwindow.RichTextBox1.SelectedText = txt_replace.Text
+            End If
+        End If
 
     End Sub
 

@@ -1,0 +1,91 @@
+' A stand-in for a browser engine, which this machine lacks: it draws nothing, and reports
+' each address it is sent to as a real engine reports a page it reached.
+' IWebBrowser has an event whose delegate returns a value (CreateNewWindow), which Visual Basic
+' can't declare; so WebBrowser is handed out as a proxy that passes each call of IWebBrowser and
+' INavigation to the member of Engine with the same name, and drops calls that Engine lacks.
+Imports System.Reflection
+Imports System.Runtime.Remoting
+Imports System.Runtime.Remoting.Messaging
+Imports System.Runtime.Remoting.Proxies
+Imports Mono.WebBrowser
+Imports Mono.WebBrowser.DOM
+
+<EngineProxy()>
+Public Class WebBrowser
+    Inherits ContextBoundObject
+End Class
+
+<AttributeUsage(AttributeTargets.Class)>
+Public Class EngineProxyAttribute
+    Inherits ProxyAttribute
+
+    Public Overrides Function CreateInstance(serverType As Type) As MarshalByRefObject
+        Return CType(New EngineProxy(serverType).GetTransparentProxy(), MarshalByRefObject)
+    End Function
+End Class
+
+Public Class EngineProxy
+    Inherits RealProxy
+    Implements IRemotingTypeInfo
+
+    Private ReadOnly engine As New Engine()
+
+    Public Sub New(serverType As Type)
+        MyBase.New(serverType)
+    End Sub
+
+    Public Property TypeName As String Implements IRemotingTypeInfo.TypeName
+
+    Public Function CanCastTo(fromType As Type, o As Object) As Boolean Implements IRemotingTypeInfo.CanCastTo
+        Return fromType Is GetType(IWebBrowser) OrElse fromType Is GetType(INavigation)
+    End Function
+
+    Public Overrides Function Invoke(msg As IMessage) As IMessage
+        Dim theCall = CType(msg, IMethodCallMessage)
+        Dim types = CType(theCall.MethodSignature, Type())
+        Dim target = GetType(Engine).GetMethod(theCall.MethodName, types)
+        Dim result As Object = Nothing
+        Dim returns = CType(theCall.MethodBase, MethodInfo).ReturnType
+        If returns.IsValueType AndAlso returns IsNot GetType(Void) Then
+            result = Activator.CreateInstance(returns)
+        End If
+        If theCall.MethodName = "get_Navigation" Then
+            result = GetTransparentProxy()
+        ElseIf target IsNot Nothing Then
+            result = target.Invoke(engine, theCall.Args)
+        End If
+        Return New ReturnMessage(result, Nothing, 0, theCall.LogicalCallContext, theCall)
+    End Function
+End Class
+
+Public Class Engine
+    Public Event LoadStarted As LoadStartedEventHandler
+    Public Event LoadCommited As LoadCommitedEventHandler
+    Public Event ProgressChanged As ProgressChangedEventHandler
+
+    Private loaded As Boolean
+
+    Public Function Load(handle As IntPtr, width As Integer, height As Integer) As Boolean
+        loaded = True
+        Return True
+    End Function
+
+    Public Function get_Initialized() As Boolean
+        Return loaded
+    End Function
+
+    Public Sub Go(url As String)
+        If url = "" Then
+            url = "about:blank"
+        ElseIf Not url.Contains(":") Then
+            url = "http://" & url
+        End If
+        RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(url, ""))
+        RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(url))
+        RaiseEvent ProgressChanged(Me, New ProgressChangedEventArgs(100, 100))
+    End Sub
+
+    Public Sub Go(url As String, flags As LoadFlags)
+        Go(url)
+    End Sub
+End Class
