@@ -5,6 +5,7 @@
 ' INavigation to the member of Engine with the same name, and drops calls that Engine lacks.
 Imports System.Reflection
 Imports System.Runtime.Remoting
+Imports System.Runtime.Remoting.Activation
 Imports System.Runtime.Remoting.Messaging
 Imports System.Runtime.Remoting.Proxies
 Imports Mono.WebBrowser
@@ -41,6 +42,9 @@ Public Class EngineProxy
     End Function
 
     Public Overrides Function Invoke(msg As IMessage) As IMessage
+        If TypeOf msg Is IConstructionCallMessage Then
+            Return New Constructed()
+        End If
         Dim theCall = CType(msg, IMethodCallMessage)
         Dim types = CType(theCall.MethodSignature, Type())
         Dim target = GetType(Engine).GetMethod(theCall.MethodName, types)
@@ -56,6 +60,22 @@ Public Class EngineProxy
         End If
         Return New ReturnMessage(result, Nothing, 0, theCall.LogicalCallContext, theCall)
     End Function
+End Class
+
+' The answer to the proxy's constructor call, which leaves the proxy as the new object.
+Public Class Constructed
+    Inherits ReturnMessage
+    Implements IConstructionReturnMessage, IMethodReturnMessage
+
+    Public Sub New()
+        MyBase.New(Nothing, Nothing, 0, Nothing, Nothing)
+    End Sub
+
+    Public ReadOnly Property NoOutArgs As Object() Implements IMethodReturnMessage.OutArgs
+        Get
+            Return New Object() {}
+        End Get
+    End Property
 End Class
 
 Public Class Engine
