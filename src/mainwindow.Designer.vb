@@ -227,10 +227,11 @@ Partial Class mainwindow
         '
         Me.txt_url.AccessibleName = "Address"
         Me.txt_url.Name = "txt_url"
-        Me.txt_url.Size = New System.Drawing.Size(600, 25)
+        Me.txt_url.Size = New System.Drawing.Size(500, 25)
         '
         'tsbt_go
         '
+        Me.tsbt_go.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.tsbt_go.Image = Global.OfficeMonkey.My.Resources.Resources.world_go
         Me.tsbt_go.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbt_go.Name = "tsbt_go"
