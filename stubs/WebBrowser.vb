@@ -83,15 +83,8 @@ Public Class Engine
     Public Event LoadCommited As LoadCommitedEventHandler
     Public Event ProgressChanged As ProgressChangedEventHandler
 
-    Private loaded As Boolean
-
     Public Function Load(handle As IntPtr, width As Integer, height As Integer) As Boolean
-        loaded = True
         Return True
-    End Function
-
-    Public Function get_Initialized() As Boolean
-        Return loaded
     End Function
 
     Public Sub Go(url As String)
@@ -103,9 +96,5 @@ Public Class Engine
         RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(url, ""))
         RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(url))
         RaiseEvent ProgressChanged(Me, New ProgressChangedEventArgs(100, 100))
-    End Sub
-
-    Public Sub Go(url As String, flags As LoadFlags)
-        Go(url)
     End Sub
 End Class
