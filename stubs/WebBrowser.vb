@@ -48,15 +48,14 @@ Public Class EngineProxy
         Dim theCall = CType(msg, IMethodCallMessage)
         Dim types = CType(theCall.MethodSignature, Type())
         Dim target = GetType(Engine).GetMethod(theCall.MethodName, types)
-        Dim result As Object = Nothing
         Dim returns = CType(theCall.MethodBase, MethodInfo).ReturnType
-        If returns.IsValueType AndAlso returns IsNot GetType(Void) Then
-            result = Activator.CreateInstance(returns)
-        End If
+        Dim result As Object = Nothing
         If theCall.MethodName = "get_Navigation" Then
             result = GetTransparentProxy()
         ElseIf target IsNot Nothing Then
             result = target.Invoke(engine, theCall.Args)
+        ElseIf returns.IsValueType AndAlso returns IsNot GetType(Void) Then
+            result = Activator.CreateInstance(returns)
         End If
         Return New ReturnMessage(result, Nothing, 0, theCall.LogicalCallContext, theCall)
     End Function

@@ -24,13 +24,14 @@ Module Ui
     Sub Run(steps As Action(Of mainwindow))
         Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
         host.Invoke(Sub()
+                        Dim window = OfficeMonkey.My.MyProject.Forms.mainwindow
                         Try
-                            OfficeMonkey.My.MyProject.Forms.mainwindow.Show()
-                            steps(OfficeMonkey.My.MyProject.Forms.mainwindow)
+                            window.Show()
+                            steps(window)
                         Catch ex As Exception
                             failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                         Finally
-                            OfficeMonkey.My.MyProject.Forms.mainwindow.Close()
+                            window.Close()
                         End Try
                     End Sub)
         If failure IsNot Nothing Then failure.Throw()
