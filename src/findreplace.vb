@@ -1,6 +1,6 @@
 Public Class findreplace
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles FindDlgGoBtn.Click
+    Private Sub FindDlgGoBtn_Click(sender As Object, e As EventArgs) Handles FindDlgGoBtn.Click
         Call findtext()
 
     End Sub
