@@ -1,5 +1,5 @@
 Public Class BrowserTests
-    Private Shared Sub OpenBrowser(w As mainwindow, homepage As String)
+    Friend Shared Sub OpenBrowser(w As mainwindow, homepage As String)
         OfficeMonkey.My.MySettings.Default.wb_hp = homepage
         w.MainTabGroup.SelectedTab = w.BrowserTab
     End Sub

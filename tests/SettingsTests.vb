@@ -1,8 +1,7 @@
 Public Class SettingsTests
     ' Opens browser mode on this home page, then the settings dialog from the Browser menu.
     Private Shared Function OpenSettings(w As mainwindow, homepage As String) As settings
-        OfficeMonkey.My.MySettings.Default.wb_hp = homepage
-        w.MainTabGroup.SelectedTab = w.BrowserTab
+        BrowserTests.OpenBrowser(w, homepage)
         w.SettingsToolStripMenuItem.PerformClick()
         Return OfficeMonkey.My.MyProject.Forms.settings
     End Function
